@@ -1,0 +1,2 @@
+Public Class ActivateProcess
+End Class

@@ -1,0 +1,3 @@
+Public Class CSv2
+    Inherits CoreSettings
+End Class

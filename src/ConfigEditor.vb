@@ -1,0 +1,2 @@
+Public Class ConfigEditor
+End Class

@@ -1,0 +1,2 @@
+Public Class CoreSettings
+End Class

@@ -1,0 +1,2 @@
+Public Class DevAppHost
+End Class

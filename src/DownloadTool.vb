@@ -1,0 +1,2 @@
+Public Class DownloadTool
+End Class

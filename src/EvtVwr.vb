@@ -1,0 +1,2 @@
+Public Class EvtVwr
+End Class

@@ -1,0 +1,2 @@
+Public Class NetAdapters
+End Class

@@ -1,0 +1,2 @@
+Public Class Offline_Package_Manager
+End Class

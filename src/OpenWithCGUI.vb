@@ -1,0 +1,2 @@
+Public Class OpenWithCGUI
+End Class

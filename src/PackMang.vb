@@ -1,0 +1,2 @@
+Public Class PackMang
+End Class

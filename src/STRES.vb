@@ -1,0 +1,3 @@
+Public Class STRES
+    Public RS As Boolean
+End Class

@@ -1,0 +1,2 @@
+Public Class SettingsStarter
+End Class

@@ -1,0 +1,2 @@
+Public Class Terminalis
+End Class

@@ -1,0 +1,3 @@
+Public Class fmgr
+    Inherits fmgrv2
+End Class

@@ -1,0 +1,3 @@
+Public Class fmgrAppL
+    Inherits fmgrv2
+End Class

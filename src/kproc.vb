@@ -1,0 +1,2 @@
+Public Class kproc
+End Class

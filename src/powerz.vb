@@ -1,0 +1,2 @@
+Public Class powerz
+End Class

@@ -1,0 +1,2 @@
+Public Class rpg
+End Class

@@ -1,0 +1,2 @@
+Public Class rtimer
+End Class

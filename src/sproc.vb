@@ -1,0 +1,2 @@
+Public Class sproc
+End Class

@@ -1,0 +1,2 @@
+Public Class tasklistz
+End Class

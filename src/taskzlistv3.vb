@@ -1,0 +1,3 @@
+Public Class taskzlistv3
+    Inherits tasklistz
+End Class
