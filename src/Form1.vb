@@ -126,6 +126,7 @@ Partial Public Class Form1
                 ' The file text is converted to Double. A missing file or non-numeric text throws,
                 ' the catch below runs, and appopacit keeps its default of 1.
                 appopacit = My.Computer.FileSystem.ReadAllText("c:\cgui\inf\f1ops.dll")
+                Opacity = appopacit
             Catch ex As Exception
                 My.Computer.FileSystem.WriteAllText("F1.txt", Environment.NewLine & " [" & TimeOfDay & "][F1] F1OPS FAILED!", True)
 

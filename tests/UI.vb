@@ -33,7 +33,7 @@ Public Module UI
     End Sub
 
     Public Function OpenForm(Of T As Form)() As T
-        Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
+        Return Application.OpenForms.OfType(Of T)().LastOrDefault()
     End Function
 
     ' Runs action and answers each modal window that opens meanwhile with the next button text;
