@@ -75,16 +75,12 @@ Public Class BarTests
     Public Sub DockButtonShowsWhileANoideaProcessRuns()
         Run(Sub()
                 Dim bar = Start()
-                IO.File.Copy("/bin/sleep", "noidea")
-                Dim noidea = Process.Start(IO.Path.GetFullPath("noidea"), "30")
-                Try
-                    Tick(bar, "procCheck_Tick")
-                    Assert.True(bar.dock_ncli.Available)
-                    Assert.False(bar.openSM_tray.Available)
-                Finally
-                    noidea.Kill()
-                    noidea.WaitForExit()
-                End Try
+                Dim noidea = Sleeper("noidea")
+                Tick(bar, "procCheck_Tick")
+                Assert.True(bar.dock_ncli.Available)
+                Assert.False(bar.openSM_tray.Available)
+                noidea.Kill()
+                noidea.WaitForExit()
                 Tick(bar, "procCheck_Tick")
                 Assert.False(bar.dock_ncli.Available)
             End Sub)

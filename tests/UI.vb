@@ -1,6 +1,9 @@
 ' Runs each test as the program runs: Form1 made through My.Forms, as the start makes it, on a UI
 ' thread of its own (so every default instance is new) in a fresh temporary working folder.
 Public Module UI
+    Private ReadOnly SystemPath As String = Environment.GetEnvironmentVariable("PATH")
+    Private ReadOnly Sleepers As New List(Of Process)
+
     Public Sub Run(body As Action)
         Dim failure As Exception = Nothing
         Dim thread As New Threading.Thread(
@@ -8,12 +11,16 @@ Public Module UI
                 Try
                     Environment.CurrentDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
                     Environment.SetEnvironmentVariable("WMI_PRODUCT_NAME_FILE", IO.Path.GetFullPath("model.txt"))
+                    Environment.SetEnvironmentVariable("PATH", IO.Path.GetFullPath("bin") & IO.Path.PathSeparator & SystemPath)
                     body()
                 Catch ex As Exception
                     failure = ex
                 Finally
                     For Each w In Application.OpenForms.Cast(Of Form).ToArray()
                         w.Close()
+                    Next
+                    For Each running In Sleepers.Where(Function(p) Not p.HasExited)
+                        running.Kill()
                     Next
                 End Try
             End Sub)
@@ -30,6 +37,11 @@ Public Module UI
 
     Public Sub Tick(bar As Form1, handler As String)
         GetType(Form1).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {bar, EventArgs.Empty})
+    End Sub
+
+    ' Raises a control's event as a user's action would, e.g. Raise(list, "DoubleClick").
+    Public Sub Raise(control As Control, eventName As String)
+        GetType(Control).GetMethod("On" & eventName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
     Public Function OpenForm(Of T As Form)() As T
@@ -53,6 +65,30 @@ Public Module UI
         action()
         timer.Dispose()
         Return said
+    End Function
+
+    ' Starts a copy of sleep under that name; the test's end kills it.
+    Public Function Sleeper(name As String) As Process
+        IO.File.Copy("/bin/sleep", name)
+        Sleeper = Process.Start(IO.Path.GetFullPath(name), "30")
+        Sleepers.Add(Sleeper)
+    End Function
+
+    ' Puts a script of that name first on PATH; run, it adds "name arguments" to started.txt.
+    Public Sub Script(name As String)
+        Dim file = IO.Path.Combine(IO.Directory.CreateDirectory("bin").FullName, name)
+        IO.File.WriteAllText(file, "#!/bin/sh" & vbLf & "echo ""$(basename ""$0"") $*"" >> '" & IO.Path.GetFullPath("started.txt") & "'" & vbLf)
+        Process.Start("chmod", "+x """ & file & """").WaitForExit()
+    End Sub
+
+    ' The lines of started.txt, once it has that many or after five seconds.
+    Public Function Started(count As Integer) As String()
+        Started = {}
+        For i = 1 To 50
+            If IO.File.Exists("started.txt") Then Started = IO.File.ReadAllLines("started.txt")
+            If Started.Length >= count Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
     End Function
 
     Public Sub Model(name As String)
