@@ -2,7 +2,7 @@
 ' thread of its own (so every default instance is new) in a fresh temporary working folder.
 Public Module UI
     Private ReadOnly SystemPath As String = Environment.GetEnvironmentVariable("PATH")
-    Private ReadOnly Sleepers As New List(Of Process)
+    Private ReadOnly Children As New List(Of Process)
 
     Public Sub Run(body As Action)
         Dim failure As Exception = Nothing
@@ -19,14 +19,15 @@ Public Module UI
                     For Each w In Application.OpenForms.Cast(Of Form).ToArray()
                         w.Close()
                     Next
-                    For Each running In Sleepers.Where(Function(p) Not p.HasExited)
+                    For Each running In Children.Where(Function(p) Not p.HasExited)
                         running.Kill()
                     Next
                 End Try
             End Sub)
         thread.SetApartmentState(Threading.ApartmentState.STA)
+        thread.IsBackground = True
         thread.Start()
-        thread.Join()
+        If Not thread.Join(60000) Then Throw New TimeoutException("A window was left waiting for an answer.")
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
@@ -71,15 +72,47 @@ Public Module UI
     Public Function Sleeper(name As String) As Process
         IO.File.Copy("/bin/sleep", name)
         Sleeper = Process.Start(IO.Path.GetFullPath(name), "30")
-        Sleepers.Add(Sleeper)
+        Children.Add(Sleeper)
     End Function
 
-    ' Puts a script of that name first on PATH; run, it adds "name arguments" to started.txt.
-    Public Sub Script(name As String)
-        Dim file = IO.Path.Combine(IO.Directory.CreateDirectory("bin").FullName, name)
+    ' Writes a script of that name in the folder (by default "bin", first on PATH); run, it adds
+    ' "name arguments" to started.txt.
+    Public Sub Script(name As String, Optional folder As String = "bin")
+        Dim file = IO.Path.Combine(IO.Directory.CreateDirectory(folder).FullName, name)
         IO.File.WriteAllText(file, "#!/bin/sh" & vbLf & "echo ""$(basename ""$0"") $*"" >> '" & IO.Path.GetFullPath("started.txt") & "'" & vbLf)
+        Executable(file)
+    End Sub
+
+    ' Mono starts a program with the backslashes of its path turned into slashes: links that path to
+    ' the literal one, as both are one path on Windows.
+    Public Sub Link(path As String)
+        Dim literal = IO.Path.GetFullPath(path)
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(literal.Replace("\", "/")))
+        Process.Start("ln", "-s """ & literal & """ """ & literal.Replace("\", "/") & """").WaitForExit()
+    End Sub
+
+    Public Sub Executable(file As String)
         Process.Start("chmod", "+x """ & file & """").WaitForExit()
     End Sub
+
+    ' Serves the folder "served" on 127.0.0.1 until the test ends; returns its address.
+    Public Function Serve() As String
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Children.Add(Process.Start(New ProcessStartInfo("python3", "-m http.server " & port & " --bind 127.0.0.1 --directory served") With {.UseShellExecute = False, .RedirectStandardError = True}))
+        For i = 1 To 50
+            Try
+                Using New Net.Sockets.TcpClient("127.0.0.1", port)
+                End Using
+                Exit For
+            Catch ex As Net.Sockets.SocketException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
+        Return "http://127.0.0.1:" & port
+    End Function
 
     ' The lines of started.txt, once it has that many or after five seconds.
     Public Function Started(count As Integer) As String()
