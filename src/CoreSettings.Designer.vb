@@ -44,7 +44,6 @@ Partial Class CoreSettings
         Me.TabControl1.Controls.Add(Me.TabPage3)
         Me.TabControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TabControl1.Name = "TabControl1"
-        Me.TabControl1.SelectedIndex = 0
         '
         'TabPage1
         '

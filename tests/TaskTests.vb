@@ -18,6 +18,8 @@ Public Class TaskTests
                 Assert.True(target.WaitForExit(5000))
                 bar.ToolStripMenuItem9.PerformClick()
                 Assert.NotEmpty(OpenForm(Of taskzlistv3)().ListView1.Items)
+                bar.TaskzchooseactToolStripMenuItem.PerformClick()
+                Assert.Equal({"No process was given."}, Answer(Sub() OpenForm(Of taskzchooseact)().Button1.PerformClick(), "OK"))
             End Sub)
     End Sub
 
