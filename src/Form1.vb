@@ -766,12 +766,13 @@ Partial Public Class Form1
 
         Dim model As String
         SettingsStarter.setlog.AppendText(Environment.NewLine & "[>] Checking W32CS...")
-        Dim searcher As ManagementObjectSearcher = New ManagementObjectSearcher(
-        "SELECT * FROM Win32_ComputerSystem")
+        Using searcher As ManagementObjectSearcher = New ManagementObjectSearcher(
+        "SELECT * FROM Win32_ComputerSystem"), results As ManagementObjectCollection = searcher.[Get]()
 
-        For Each queryObj As ManagementObject In searcher.[Get]()
-            model = queryObj("model").ToString()
-        Next
+            For Each queryObj As ManagementObject In results
+                model = queryObj("model").ToString()
+            Next
+        End Using
 
         If model.Contains("Virtual Machine") Then
             Dim vbox As New vboxwarning

@@ -4,14 +4,16 @@
 ' /sys/class/dmi/id/product_name, else "" when that file is absent.
 Namespace System.Management
     Public Class ManagementObjectSearcher
+        Implements IDisposable
+
         Private ReadOnly query As String
 
         Public Sub New(queryString As String)
             query = queryString
         End Sub
 
-        Public Function [Get]() As List(Of ManagementObject)
-            Dim found As New List(Of ManagementObject)
+        Public Function [Get]() As ManagementObjectCollection
+            Dim found As New ManagementObjectCollection
             If query.IndexOf("Win32_ComputerSystem", StringComparison.OrdinalIgnoreCase) >= 0 Then
                 Dim productFile = If(Environment.GetEnvironmentVariable("WMI_PRODUCT_NAME_FILE"), "/sys/class/dmi/id/product_name")
                 Dim model = If(IO.File.Exists(productFile), IO.File.ReadAllText(productFile).Trim(), "")
@@ -19,6 +21,18 @@ Namespace System.Management
             End If
             Return found
         End Function
+
+        ' The stand-in holds no native resources, so there is nothing to release.
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
+    End Class
+
+    Public Class ManagementObjectCollection
+        Inherits List(Of ManagementObject)
+        Implements IDisposable
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class ManagementObject
