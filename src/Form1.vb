@@ -467,7 +467,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Runs every 50 seconds. This is the same three-way network test as in Load.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles netchecker.Tick
+    Private Sub netchecker_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles netchecker.Tick
         Try
             If My.Computer.Network.IsAvailable Then
 
@@ -605,7 +605,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same sequence as the openSM_tray handler, with the process name in Tag.
     ''' </summary>
-    Private Sub appz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dock_ncli.Click
+    Private Sub dock_ncli_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dock_ncli.Click
         Dim runme As New taskzchooseact
         runme.Tag = "noidea"
         runme.Show()
@@ -667,7 +667,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles openSM_tray.Click
+    Private Sub openSM_tray_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles openSM_tray.Click
         Dim runme As New taskzchooseact
         runme.Tag = "opensm"
         runme.Show()

@@ -59,7 +59,7 @@ Public Class BarTests
                 Assert.Equal(total, bar.curramusage.Maximum)
                 Assert.Null(OpenForm(Of rtimer)())
                 bar.curnet.Text = ""
-                Tick(bar, "Timer1_Tick")
+                Tick(bar, "netchecker_Tick")
                 If Not Global.CoreGUI.My.MyProject.Computer.Network.IsAvailable Then
                     Assert.Equal("Not Connected", bar.curnet.Text)
                 ElseIf bar.curnet.Text = "" Then
