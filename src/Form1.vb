@@ -330,11 +330,11 @@ Partial Public Class Form1
 
             If STRES.RS = True Then
 
-                Dim po2 As Integer
+                Dim answer As Integer
                 ' This is a second confirmation. Only Yes exits, and No or Cancel keep the bar
                 ' running.
-                po2 = MsgBox("Are you sure you want to close CoreGUI?", vbYesNoCancel)
-                If po2 = vbYes Then
+                answer = MsgBox("Are you sure you want to close CoreGUI?", vbYesNoCancel)
+                If answer = vbYes Then
                     Application.Exit()
                 Else
                 End If
@@ -490,9 +490,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RunProgramToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RunProgramToolStripMenuItem.Click
-        Dim tskmgr As New rpg
-        tskmgr.Show()
-        tskmgr.BringToFront()
+        Dim runprog As New rpg
+        runprog.Show()
+        runprog.BringToFront()
     End Sub
 
     Private Sub DownloadToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DownloadToolStripMenuItem.Click
@@ -683,9 +683,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub curscrnres_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles curscrnres.Click
-        Dim netman As New CoreSettings
-        netman.TabControl1.SelectedTab = netman.TabPage2
-        netman.Show()
+        Dim scrnset As New CoreSettings
+        scrnset.TabControl1.SelectedTab = scrnset.TabPage2
+        scrnset.Show()
     End Sub
 
     Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
@@ -743,9 +743,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub AceyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AceyToolStripMenuItem.Click
-        Dim ayz As Integer
-        ayz = MsgBox("Are you sure you want to enable ACEY?" & Environment.NewLine & "This is highly NOT recommended if you don't know what you are doing!", vbYesNoCancel, "Acey")
-        If ayz = vbYes Then
+        Dim answer As Integer
+        answer = MsgBox("Are you sure you want to enable ACEY?" & Environment.NewLine & "This is highly NOT recommended if you don't know what you are doing!", vbYesNoCancel, "Acey")
+        If answer = vbYes Then
             ' This overwrites the file with "true", the same content the logon-screen path writes
             ' in Load.
             My.Computer.FileSystem.WriteAllText("c:\cgui\acey.dll", "true", False)
