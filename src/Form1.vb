@@ -48,9 +48,9 @@ Partial Public Class Form1
                 My.Computer.FileSystem.CreateDirectory("c:\cgui\inf")
                 Terminalis.TextBox1.AppendText(Environment.NewLine & "[" & TimeOfDay & "][F1] Created success!")
             Catch ex As Exception
-                Terminalis.TextBox1.AppendText(Environment.NewLine & "[" & TimeOfDay & "][F1] failed. " & ex.Message.ToString())
+                Terminalis.TextBox1.AppendText(Environment.NewLine & "[" & TimeOfDay & "][F1] failed. " & ex.Message)
                 unsignedCrash()
-                unsignedAppCrashLog = ex.Message.ToString()
+                unsignedAppCrashLog = ex.Message
 
             End Try
         End If
@@ -58,7 +58,7 @@ Partial Public Class Form1
         My.Computer.FileSystem.WriteAllText("F1.txt", Environment.NewLine & " [" & TimeOfDay & "][F1] checking for LUI...", True)
         ' Logon-screen mode. It applies only when this executable runs from that exact path,
         ' compared case-insensitively.
-        If Application.ExecutablePath.ToString().ToLower() = "c:\windows\system32\logonui.exe".ToLower() Then
+        If Application.ExecutablePath.ToLower() = "c:\windows\system32\logonui.exe" Then
             ' Nearly transparent, so the bar does not flash before it is hidden.
             Opacity = 0.01
 
@@ -77,7 +77,7 @@ Partial Public Class Form1
                     Process.Start("c:\cgui\logonui.exe")
                 Catch ex As Exception
                     unsignedCrash()
-                    unsignedAppCrashLog = ex.Message.ToString()
+                    unsignedAppCrashLog = ex.Message
                 End Try
             End If
             ' The designer enables netchecker, freerambar and procCheck at construction, so they
@@ -103,11 +103,9 @@ Partial Public Class Form1
 
             ' Docks a 25-pixel bar at the bottom of the primary screen. For 1920x1080 it sits at
             ' y=1055 and is 1920x25.
-            Dim tmpheight As Integer = ((My.Computer.Screen.Bounds.Height) - 25)
-            Dim tmpwidth As Integer = ((My.Computer.Screen.Bounds.Width))
             My.Computer.FileSystem.WriteAllText("F1.txt", Environment.NewLine & " [" & TimeOfDay & "][F1] Updating Location...", True)
-            Location = New System.Drawing.Point(0, tmpheight)
-            Size = New System.Drawing.Point(tmpwidth, 25)
+            Location = New System.Drawing.Point(0, My.Computer.Screen.Bounds.Height - 25)
+            Size = New System.Drawing.Size(My.Computer.Screen.Bounds.Width, 25)
             ToolStrip1.Size = Me.Size
             Me.TopMost = True
 
@@ -130,7 +128,7 @@ Partial Public Class Form1
             Catch ex As Exception
                 My.Computer.FileSystem.WriteAllText("F1.txt", Environment.NewLine & " [" & TimeOfDay & "][F1] F1OPS FAILED!", True)
 
-                Terminalis.TextBox1.AppendText(Environment.NewLine & "[" & TimeOfDay & "][F1] Failed! " & ex.Message.ToString())
+                Terminalis.TextBox1.AppendText(Environment.NewLine & "[" & TimeOfDay & "][F1] Failed! " & ex.Message)
                 unsignedAppCrashLog = "An error occurred whilst loading f1ops.dll." & Environment.NewLine & "Please check your CoreGUI Settings configuration is correct. Some values have been reset to default."
                 unsignedCrash()
             End Try
@@ -174,7 +172,7 @@ Partial Public Class Form1
                     curnet.Image = My.Resources.NoNetworkAdapter
                 End If
             Catch ex As Exception
-                My.Computer.FileSystem.WriteAllText("F1.txt", Environment.NewLine & " [" & TimeOfDay & "][F1] [ERROR] Crash @ " & ex.Message.ToString(), True)
+                My.Computer.FileSystem.WriteAllText("F1.txt", Environment.NewLine & " [" & TimeOfDay & "][F1] [ERROR] Crash @ " & ex.Message, True)
 
             End Try
 
@@ -202,7 +200,7 @@ Partial Public Class Form1
                     Try
                         ' This is an exact, case-sensitive string match, so only a file at this
                         ' exact path is launched. Every other file in autostart is only logged.
-                        If foundFile.ToString() = "c:\cgui\autostart\cguiwp32.exe" Then
+                        If foundFile = "c:\cgui\autostart\cguiwp32.exe" Then
                             My.Computer.FileSystem.WriteAllText("F1.txt", Environment.NewLine & " [" & TimeOfDay & "][F1] CGUIWP32 detection...", True)
 
                             Dim proc1 = Process.GetProcessesByName("cguiwp32")
@@ -224,10 +222,10 @@ Partial Public Class Form1
 
                         End If
                     Catch ex As Exception
-                        My.Computer.FileSystem.WriteAllText("F1.txt", Environment.NewLine & " [" & TimeOfDay & "][F1] [ERROR] Crash @ " & ex.Message.ToString(), True)
+                        My.Computer.FileSystem.WriteAllText("F1.txt", Environment.NewLine & " [" & TimeOfDay & "][F1] [ERROR] Crash @ " & ex.Message, True)
 
                         unsignedCrash()
-                        unsignedAppCrashLog = ex.Message.ToString()
+                        unsignedAppCrashLog = ex.Message
 
                     End Try
                 Next
@@ -237,10 +235,10 @@ Partial Public Class Form1
                     My.Computer.FileSystem.CreateDirectory("c:\cgui\autostart\")
                     My.Computer.FileSystem.WriteAllText("F1.txt", Environment.NewLine & " [" & TimeOfDay & "][F1] done!", True)
                 Catch ex As Exception
-                    My.Computer.FileSystem.WriteAllText("F1.txt", Environment.NewLine & " [" & TimeOfDay & "][F1] [ERROR] Crash @ " & ex.Message.ToString(), True)
+                    My.Computer.FileSystem.WriteAllText("F1.txt", Environment.NewLine & " [" & TimeOfDay & "][F1] [ERROR] Crash @ " & ex.Message, True)
 
                     unsignedCrash()
-                    unsignedAppCrashLog = ex.Message.ToString()
+                    unsignedAppCrashLog = ex.Message
                 End Try
 
             End If
@@ -301,7 +299,7 @@ Partial Public Class Form1
                 End If
 
             Catch ex As Exception
-                My.Computer.FileSystem.WriteAllText("F1.txt", Environment.NewLine & " [" & TimeOfDay & "][F1] [ERROR] Crash @ " & ex.Message.ToString(), True)
+                My.Computer.FileSystem.WriteAllText("F1.txt", Environment.NewLine & " [" & TimeOfDay & "][F1] [ERROR] Crash @ " & ex.Message, True)
 
             End Try
             Terminalis.TextBox1.AppendText(Environment.NewLine & "[" & TimeOfDay & "][F1] Starting ResChecker...")
@@ -320,7 +318,7 @@ Partial Public Class Form1
         Dim dialog As confrestzdrp
         dialog = New confrestzdrp
 
-        dialog.AppNM = Me.Text.ToString()
+        dialog.AppNM = Me.Text
         dialog.apptp = "Exit CoreGUI"
         dialog.ShowDialog()
 
@@ -379,7 +377,7 @@ Partial Public Class Form1
                 Process.Start(SpecialDirectories.Desktop & "\" & "noidea.exe")
             Catch ex As Exception
                 unsignedCrash()
-                unsignedAppCrashLog = ex.Message.ToString()
+                unsignedAppCrashLog = ex.Message
             End Try
 
 
@@ -390,7 +388,7 @@ Partial Public Class Form1
                     Process.Start("c:\core2coregui\noidea.exe")
                 Catch ex As Exception
                     unsignedCrash()
-                    unsignedAppCrashLog = ex.Message.ToString()
+                    unsignedAppCrashLog = ex.Message
                 End Try
             Else
                 If disableIE = True Then
@@ -484,7 +482,7 @@ Partial Public Class Form1
                 curnet.Image = My.Resources.NoNetworkAdapter
             End If
         Catch ex As Exception
-            My.Computer.FileSystem.WriteAllText("F1.txt", Environment.NewLine & " [" & TimeOfDay & "][F1] [ERROR] Crash @ " & ex.Message.ToString(), True)
+            My.Computer.FileSystem.WriteAllText("F1.txt", Environment.NewLine & " [" & TimeOfDay & "][F1] [ERROR] Crash @ " & ex.Message, True)
 
         End Try
     End Sub
@@ -523,16 +521,13 @@ Partial Public Class Form1
             'PhysicalMemory
             physmem = physmem / 1024
             availmem = availmem / 1024
-            Dim totalphysmem = physmem
-            physmem = Convert.ToInt32(physmem)
-            availmem = Convert.ToInt32(availmem)
             ' Value must stay within 0..Maximum or the bar throws, and the outer Catch logs it.
             ' Example: 16 GB total and 6 GB free give Maximum 16, Value 10 and "10GB / 16GB RAM in
             ' use".
             curramusage.Maximum = physmem
             curramusage.Value = physmem - availmem
             Try
-                curmemusage.Text = (totalphysmem - availmem) & "GB / " & physmem & "GB RAM in use"
+                curmemusage.Text = (physmem - availmem) & "GB / " & physmem & "GB RAM in use"
             Catch ex As Exception
             End Try
 
@@ -544,7 +539,7 @@ Partial Public Class Form1
                 'do nothing
             End If
         Catch ex As Exception
-            My.Computer.FileSystem.WriteAllText("F1.txt", Environment.NewLine & " [" & TimeOfDay & "][F1] [ERROR] Crash @ " & ex.Message.ToString(), True)
+            My.Computer.FileSystem.WriteAllText("F1.txt", Environment.NewLine & " [" & TimeOfDay & "][F1] [ERROR] Crash @ " & ex.Message, True)
 
         End Try
         My.Computer.FileSystem.WriteAllText("FreeRamBar.txt", Environment.NewLine & " [" & TimeOfDay & "][frb] Running now...done!", True)
@@ -707,10 +702,8 @@ Partial Public Class Form1
             Debug.WriteLine("[" & My.Application.Info.AssemblyName & "] [F1] ")
 
 
-            Dim tmpheight As Integer = ((My.Computer.Screen.Bounds.Height) - 25)
-            Dim tmpwidth As Integer = ((My.Computer.Screen.Bounds.Width))
-            Location = New System.Drawing.Point(0, tmpheight)
-            Size = New System.Drawing.Point(tmpwidth, 25)
+            Location = New System.Drawing.Point(0, My.Computer.Screen.Bounds.Height - 25)
+            Size = New System.Drawing.Size(My.Computer.Screen.Bounds.Width, 25)
             ToolStrip1.Size = Me.Size
             Me.TopMost = True
 
@@ -808,7 +801,7 @@ Partial Public Class Form1
         Dim dialog As confrestzdrp
         dialog = New confrestzdrp
 
-        dialog.AppNM = Me.Text.ToString()
+        dialog.AppNM = Me.Text
         dialog.apptp = "Reload CoreGUI"
         dialog.ShowDialog()
 
